@@ -61,10 +61,10 @@ Public Class Ribbon1
         ' As with the gallery button, nothing runs when QD_Enabledx() returns True.
         If QD_Enabledx() Then Exit Sub
 
-        ' Errors raised by OpenXlFile_And_Run are ignored, so a failed tool run shows nothing to
-        ' the user.
+        ' An error raised by OpenXlFile_And_Run is shown to the user in a message box.
         On Error Resume Next
         OpenXlFile_And_Run("QDTOOLS.OCX", "RunContadorCeldas_QDC")
+        If Err.Number <> 0 Then MsgBox(Err.Description)
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Button6.Click
@@ -72,6 +72,7 @@ Public Class Ribbon1
 
         On Error Resume Next
         OpenXlFile_And_Run("QDTOOLS.OCX", "FORMATO_TEXTO_NUMERO_NUMERO_A_TEXTO_QDC")
+        If Err.Number <> 0 Then MsgBox(Err.Description)
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Button7.Click
@@ -79,6 +80,7 @@ Public Class Ribbon1
 
         On Error Resume Next
         OpenXlFile_And_Run("QDTOOLS.OCX", "cambiar_signo_QDC")
+        If Err.Number <> 0 Then MsgBox(Err.Description)
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Button8.Click
@@ -87,6 +89,7 @@ Public Class Ribbon1
 
         On Error Resume Next
         OpenXlFile_And_Run("QDTOOLS.OCX", "prcCopyColorsFrom_QDC")
+        If Err.Number <> 0 Then MsgBox(Err.Description)
     End Sub
 
 End Class
