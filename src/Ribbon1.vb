@@ -4,10 +4,7 @@ Public Class Ribbon1
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handles the Charts Gallery (Wizard) button.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Wizard.Click
+    Private Sub Wizard_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Wizard.Click
         ' The gallery opens only when QD_Enabledx() returns False; a True result leaves the click
         ' with no effect.
         If QD_Enabledx() Then
@@ -40,17 +37,14 @@ Public Class Ribbon1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs)
     End Sub
 
-    ''' <summary>
-    ''' This handles the Register button, not Button3.
-    ''' </summary>
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Register.Click
+    Private Sub Register_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Register.Click
         ShowFormulario()
     End Sub
 
     Private Sub Support_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Support.Click
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles Button1.Click
         System.Diagnostics.Process.Start("http://www.sample-tools.example/")
     End Sub
 
