@@ -32,8 +32,8 @@ Module Module1
     End Sub
 
     Private Function AddInFile(ByVal sFile As String) As String
-        Dim sFolder As String = New Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase).LocalPath
-        Return System.IO.Path.Combine(System.IO.Path.GetDirectoryName(sFolder), sFile)
+        Dim sAddInPath As String = New Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase).LocalPath
+        Return System.IO.Path.Combine(System.IO.Path.GetDirectoryName(sAddInPath), sFile)
     End Function
 
 End Module
